@@ -38,7 +38,7 @@ Partial Class FormSalesTaxCalc
         Me.ButtonExit = New System.Windows.Forms.Button()
         Me.TextBoxItemListPrice = New System.Windows.Forms.TextBox()
         Me.LabelWannaGoAgain = New System.Windows.Forms.Label()
-        Me.Label1 = New System.Windows.Forms.Label()
+        Me.LabelKeysActive = New System.Windows.Forms.Label()
         CType(Me.PictureBoxLogo, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -236,17 +236,17 @@ Partial Class FormSalesTaxCalc
         Me.LabelWannaGoAgain.TabIndex = 12
         Me.LabelWannaGoAgain.Text = "Press ""CLEAR"" to reset"
         '
-        'Label1
+        'LabelKeysActive
         '
-        Me.Label1.AutoSize = True
-        Me.Label1.BackColor = System.Drawing.Color.FromArgb(CType(CType(34, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.Label1.Font = New System.Drawing.Font("OCR A Extended", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label1.ForeColor = System.Drawing.Color.Red
-        Me.Label1.Location = New System.Drawing.Point(236, 311)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(306, 20)
-        Me.Label1.TabIndex = 13
-        Me.Label1.Text = "TAB, ESC, ENTER keys active"
+        Me.LabelKeysActive.AutoSize = True
+        Me.LabelKeysActive.BackColor = System.Drawing.Color.FromArgb(CType(CType(34, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.LabelKeysActive.Font = New System.Drawing.Font("OCR A Extended", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelKeysActive.ForeColor = System.Drawing.Color.Red
+        Me.LabelKeysActive.Location = New System.Drawing.Point(236, 311)
+        Me.LabelKeysActive.Name = "LabelKeysActive"
+        Me.LabelKeysActive.Size = New System.Drawing.Size(306, 20)
+        Me.LabelKeysActive.TabIndex = 13
+        Me.LabelKeysActive.Text = "TAB, ESC, ENTER keys active"
         '
         'FormSalesTaxCalc
         '
@@ -257,7 +257,7 @@ Partial Class FormSalesTaxCalc
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
         Me.CancelButton = Me.ButtonClear
         Me.ClientSize = New System.Drawing.Size(937, 616)
-        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.LabelKeysActive)
         Me.Controls.Add(Me.LabelWannaGoAgain)
         Me.Controls.Add(Me.TextBoxItemListPrice)
         Me.Controls.Add(Me.ButtonExit)
@@ -299,6 +299,6 @@ Partial Class FormSalesTaxCalc
     Friend WithEvents ButtonExit As System.Windows.Forms.Button
     Friend WithEvents TextBoxItemListPrice As System.Windows.Forms.TextBox
     Friend WithEvents LabelWannaGoAgain As System.Windows.Forms.Label
-    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents LabelKeysActive As System.Windows.Forms.Label
 
 End Class
